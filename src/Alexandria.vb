@@ -113,7 +113,7 @@ Public Class Alexandria
                 StoreDetails = New XmlDocument
                 StoreDetails.LoadXml(BillCopyDetail)
             Else
-                Throw New ApplicationException(BillCopyHeader & " - ssp_BillCopyDetail4Print")
+                Throw New ApplicationException(BillCopyDetail & " - ssp_BillCopyDetail4Print")
             End If
 
             ErrChk = 3
@@ -123,7 +123,7 @@ Public Class Alexandria
                     StoreXML = New XmlDocument
                     StoreXML.LoadXml(StoreResult)
                 Else
-                    Throw New ApplicationException(BillCopyHeader & " - ssp_GetStoreDetails4PrintOut")
+                    Throw New ApplicationException(StoreResult & " - ssp_GetStoreDetails4PrintOut")
                 End If
             End If
 
@@ -141,7 +141,7 @@ Public Class Alexandria
                     CustomerXML = New XmlDocument
                     CustomerXML.LoadXml(CustomerResult)
                 Else
-                    Throw New ApplicationException(BillCopyHeader & " - ssp_GetCustomerDetails4PrintOut")
+                    Throw New ApplicationException(CustomerResult & " - ssp_GetCustomerDetails4PrintOut")
                 End If
                 CustomerDetails = CustomerXML.DocumentElement.SelectSingleNode("//CustomerDetails/Customer")
             Else
