@@ -132,7 +132,7 @@ Public Class Alexandria
 
             Header = HeaderXML.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
 
-            CustomerCode = Header.Attributes.Item("CustomerCode").Value
+            CustomerCode = Header.Attributes.ItemOf("CustomerCode").Value
             ' An empty code or "0" means the bill has no customer. Such bills get the blank
             ' customer record below.
             If CustomerCode <> "" And CustomerCode <> "0" And CustomerCode IsNot Nothing Then
@@ -146,7 +146,7 @@ Public Class Alexandria
                 CustomerDetails = CustomerXML.DocumentElement.SelectSingleNode("//CustomerDetails/Customer")
             Else
                 ' Every attribute read later in the address step is present here with an empty
-                ' value. Without it, Attributes.Item would return Nothing and reading .Value would
+                ' value. Without it, Attributes.ItemOf would return Nothing and reading .Value would
                 ' throw.
                 CustomerResult = "<CustomerDetails><Customer CustomerNameCode='' CustomerCode='' CustomerName='' " &
                                  "GenderName='' CustomerGroupName='' AlternateCode='' CAAddress1='' CAAddress2='' CAAddress3='' CAPinCode='' " &
@@ -183,66 +183,66 @@ Public Class Alexandria
             End If
             XR.pbxClientLogo.ImageUrl = "/shopaid/logo/" & Replace(SID.Information, " ", "") & "/BillLogo.jpg"
 
-            XR.lblStoreBrand.Text = xn1.Attributes.Item("StoreBrandName").Value
+            XR.lblStoreBrand.Text = xn1.Attributes.ItemOf("StoreBrandName").Value
 
             ErrChk = 7
             sb2 = New StringBuilder
 
             ' Each non-empty address part is followed by a comma. City and pincode are joined as
             ' "City - 123456." only when both are present; otherwise the city is written alone.
-            If xn1.Attributes.Item("Address1").Value <> "" Then
-                sb2.Append(xn1.Attributes.Item("Address1").Value & ",")
+            If xn1.Attributes.ItemOf("Address1").Value <> "" Then
+                sb2.Append(xn1.Attributes.ItemOf("Address1").Value & ",")
             End If
 
-            If xn1.Attributes.Item("Address2").Value <> "" Then
-                sb2.Append(xn1.Attributes.Item("Address2").Value & ",")
+            If xn1.Attributes.ItemOf("Address2").Value <> "" Then
+                sb2.Append(xn1.Attributes.ItemOf("Address2").Value & ",")
             End If
 
             ErrChk = 8
-            If xn1.Attributes.Item("Address3").Value <> "" Then
-                sb2.Append(xn1.Attributes.Item("Address3").Value & ",")
+            If xn1.Attributes.ItemOf("Address3").Value <> "" Then
+                sb2.Append(xn1.Attributes.ItemOf("Address3").Value & ",")
             End If
 
-            If xn1.Attributes.Item("CityName").Value <> "" And xn1.Attributes.Item("Pincode").Value <> "" Then
+            If xn1.Attributes.ItemOf("CityName").Value <> "" And xn1.Attributes.ItemOf("Pincode").Value <> "" Then
 
-                sb2.Append(xn1.Attributes.Item("CityName").Value & " - " & xn1.Attributes.Item("Pincode").Value & ".")
+                sb2.Append(xn1.Attributes.ItemOf("CityName").Value & " - " & xn1.Attributes.ItemOf("Pincode").Value & ".")
             Else
-                sb2.Append(xn1.Attributes.Item("CityName").Value)
+                sb2.Append(xn1.Attributes.ItemOf("CityName").Value)
             End If
 
-            If xn1.Attributes.Item("LandLine").Value <> "" Then
-                sb2.Append(xn1.Attributes.Item("LandLine").Value & ",")
+            If xn1.Attributes.ItemOf("LandLine").Value <> "" Then
+                sb2.Append(xn1.Attributes.ItemOf("LandLine").Value & ",")
             End If
 
             ErrChk = 9
             XR.lblStoreDetails.Text = sb2.ToString
             sb2 = New StringBuilder
 
-            If CustomerDetails.Attributes.Item("CustomerName").Value <> "" Then
-                sb2.Append(CustomerDetails.Attributes.Item("CustomerName").Value & ",")
+            If CustomerDetails.Attributes.ItemOf("CustomerName").Value <> "" Then
+                sb2.Append(CustomerDetails.Attributes.ItemOf("CustomerName").Value & ",")
             End If
 
-            If CustomerDetails.Attributes.Item("CAAddress1").Value <> "" Then
-                sb2.Append(CustomerDetails.Attributes.Item("CAAddress1").Value & ",")
+            If CustomerDetails.Attributes.ItemOf("CAAddress1").Value <> "" Then
+                sb2.Append(CustomerDetails.Attributes.ItemOf("CAAddress1").Value & ",")
             End If
 
-            If CustomerDetails.Attributes.Item("CAAddress2").Value <> "" Then
-                sb2.Append(CustomerDetails.Attributes.Item("CAAddress2").Value & ",")
+            If CustomerDetails.Attributes.ItemOf("CAAddress2").Value <> "" Then
+                sb2.Append(CustomerDetails.Attributes.ItemOf("CAAddress2").Value & ",")
             End If
-            If CustomerDetails.Attributes.Item("CAAddress3").Value <> "" Then
-                sb2.Append(CustomerDetails.Attributes.Item("CAAddress3").Value & ",")
+            If CustomerDetails.Attributes.ItemOf("CAAddress3").Value <> "" Then
+                sb2.Append(CustomerDetails.Attributes.ItemOf("CAAddress3").Value & ",")
             End If
 
             ErrChk = 10
             ' Same rule as the store address, except that no full stop follows the pincode.
-            If CustomerDetails.Attributes.Item("CACityName").Value <> "" And CustomerDetails.Attributes.Item("CAPinCode").Value <> "" Then
-                sb2.Append(CustomerDetails.Attributes.Item("CACityName").Value & " - " & CustomerDetails.Attributes.Item("CAPinCode").Value)
+            If CustomerDetails.Attributes.ItemOf("CACityName").Value <> "" And CustomerDetails.Attributes.ItemOf("CAPinCode").Value <> "" Then
+                sb2.Append(CustomerDetails.Attributes.ItemOf("CACityName").Value & " - " & CustomerDetails.Attributes.ItemOf("CAPinCode").Value)
             Else
-                sb2.Append(CustomerDetails.Attributes.Item("CACityName").Value)
+                sb2.Append(CustomerDetails.Attributes.ItemOf("CACityName").Value)
             End If
 
-            If CustomerDetails.Attributes.Item("CALandLine").Value <> "" Then
-                sb2.Append(CustomerDetails.Attributes.Item("CALandLine").Value & ",")
+            If CustomerDetails.Attributes.ItemOf("CALandLine").Value <> "" Then
+                sb2.Append(CustomerDetails.Attributes.ItemOf("CALandLine").Value & ",")
             End If
 
             XR.lblCustomerDetails.Text = sb2.ToString
@@ -251,7 +251,7 @@ Public Class Alexandria
             ' Series and number are joined with no separator, so series "A" with number 125 prints
             ' "A125".
             XR.cellInvoiceNumber.Text = Print_TransactionSeries & Print_TransactionNumber
-            XR.cellInvoiceDate.Text = Header.Attributes.Item("BillDate").Value
+            XR.cellInvoiceDate.Text = Header.Attributes.ItemOf("BillDate").Value
 
             ' These sums must run before the table is padded further down. The padding rows hold
             ' DBNull, and CDbl would throw on them.
@@ -274,7 +274,7 @@ Public Class Alexandria
             ' the items.
             XR.cellInvVal.Text = CurrencyDesc & "   " & Format(TDiscount, "FIXED")
             XR.cellTotDisc.Text = CurrencyDesc & "   " & Format(Val(bdiscamt), "FIXED")
-            XR.lblTotalAmt.Text = CurrencyDesc & "   " & Format(Val(Header.Attributes.Item("BillAmount").Value), "FIXED")
+            XR.lblTotalAmt.Text = CurrencyDesc & "   " & Format(Val(Header.Attributes.ItemOf("BillAmount").Value), "FIXED")
 
             ErrChk = 15
             For Each DR In ds.Tables("Product").Rows
