@@ -66,8 +66,8 @@ Public Class Alexandria
         Dim reader As StringReader
         Dim CustomerResult As String
         Dim CustomerXML As XmlDocument
-        Dim xn1 As XmlNode
-        Dim StoreDetails As XmlDocument
+        Dim StoreDetails As XmlNode
+        Dim DetailXML As XmlDocument
         Dim DiscAmount As Double = 0
         Dim bdiscamt As Double = 0
         Dim TDiscount As Double = 0
@@ -110,8 +110,8 @@ Public Class Alexandria
 
             'Detail
             If BillCopyDetail.Contains("<BillInfo>") Then
-                StoreDetails = New XmlDocument
-                StoreDetails.LoadXml(BillCopyDetail)
+                DetailXML = New XmlDocument
+                DetailXML.LoadXml(BillCopyDetail)
             Else
                 Throw New ApplicationException(BillCopyDetail & " - ssp_BillCopyDetail4Print")
             End If
@@ -128,7 +128,7 @@ Public Class Alexandria
             End If
 
             ErrChk = 4
-            xn1 = StoreXML.DocumentElement.SelectSingleNode("//StoreDetails/Store")
+            StoreDetails = StoreXML.DocumentElement.SelectSingleNode("//StoreDetails/Store")
 
             Header = HeaderXML.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
 
@@ -183,35 +183,35 @@ Public Class Alexandria
             End If
             XR.pbxClientLogo.ImageUrl = "/shopaid/logo/" & Replace(SID.Information, " ", "") & "/BillLogo.jpg"
 
-            XR.lblStoreBrand.Text = xn1.Attributes.ItemOf("StoreBrandName").Value
+            XR.lblStoreBrand.Text = StoreDetails.Attributes.ItemOf("StoreBrandName").Value
 
             ErrChk = 7
             sb2 = New StringBuilder
 
             ' Each non-empty address part is followed by a comma. City and pincode are joined as
             ' "City - 123456." only when both are present; otherwise the city is written alone.
-            If xn1.Attributes.ItemOf("Address1").Value <> "" Then
-                sb2.Append(xn1.Attributes.ItemOf("Address1").Value & ",")
+            If StoreDetails.Attributes.ItemOf("Address1").Value <> "" Then
+                sb2.Append(StoreDetails.Attributes.ItemOf("Address1").Value & ",")
             End If
 
-            If xn1.Attributes.ItemOf("Address2").Value <> "" Then
-                sb2.Append(xn1.Attributes.ItemOf("Address2").Value & ",")
+            If StoreDetails.Attributes.ItemOf("Address2").Value <> "" Then
+                sb2.Append(StoreDetails.Attributes.ItemOf("Address2").Value & ",")
             End If
 
             ErrChk = 8
-            If xn1.Attributes.ItemOf("Address3").Value <> "" Then
-                sb2.Append(xn1.Attributes.ItemOf("Address3").Value & ",")
+            If StoreDetails.Attributes.ItemOf("Address3").Value <> "" Then
+                sb2.Append(StoreDetails.Attributes.ItemOf("Address3").Value & ",")
             End If
 
-            If xn1.Attributes.ItemOf("CityName").Value <> "" And xn1.Attributes.ItemOf("Pincode").Value <> "" Then
+            If StoreDetails.Attributes.ItemOf("CityName").Value <> "" And StoreDetails.Attributes.ItemOf("Pincode").Value <> "" Then
 
-                sb2.Append(xn1.Attributes.ItemOf("CityName").Value & " - " & xn1.Attributes.ItemOf("Pincode").Value & ".")
+                sb2.Append(StoreDetails.Attributes.ItemOf("CityName").Value & " - " & StoreDetails.Attributes.ItemOf("Pincode").Value & ".")
             Else
-                sb2.Append(xn1.Attributes.ItemOf("CityName").Value)
+                sb2.Append(StoreDetails.Attributes.ItemOf("CityName").Value)
             End If
 
-            If xn1.Attributes.ItemOf("LandLine").Value <> "" Then
-                sb2.Append(xn1.Attributes.ItemOf("LandLine").Value & ",")
+            If StoreDetails.Attributes.ItemOf("LandLine").Value <> "" Then
+                sb2.Append(StoreDetails.Attributes.ItemOf("LandLine").Value & ",")
             End If
 
             ErrChk = 9
