@@ -70,7 +70,7 @@ Public Class Alexandria
         Dim DetailXML As XmlDocument
         Dim DiscAmount As Double = 0
         Dim bdiscamt As Double = 0
-        Dim TDiscount As Double = 0
+        Dim InvoiceValue As Double = 0
 
         Try
 
@@ -264,7 +264,7 @@ Public Class Alexandria
             Next
 
             For Each DR In ds.Tables("Product").Rows
-                TDiscount = TDiscount + CDbl(DR.Item("GrossWithoutBDiscount"))
+                InvoiceValue = InvoiceValue + CDbl(DR.Item("GrossWithoutBDiscount"))
             Next
 
             ErrChk = 14
@@ -272,7 +272,7 @@ Public Class Alexandria
             ' "1234.50". The invoice value is the sum of GrossWithoutBDiscount, the discount is
             ' the sum of Discount, and the total comes from the header BillAmount rather than from
             ' the items.
-            XR.cellInvVal.Text = CurrencyDesc & "   " & Format(TDiscount, "FIXED")
+            XR.cellInvVal.Text = CurrencyDesc & "   " & Format(InvoiceValue, "FIXED")
             XR.cellTotDisc.Text = CurrencyDesc & "   " & Format(Val(bdiscamt), "FIXED")
             XR.lblTotalAmt.Text = CurrencyDesc & "   " & Format(Val(Header.Attributes.ItemOf("BillAmount").Value), "FIXED")
 
