@@ -273,7 +273,7 @@ Public Class Alexandria
             ' the sum of Discount, and the total comes from the header BillAmount rather than from
             ' the items.
             XR.cellInvVal.Text = CurrencyDesc & "   " & Format(InvoiceValue, "FIXED")
-            XR.cellTotDisc.Text = CurrencyDesc & "   " & Format(Val(bdiscamt), "FIXED")
+            XR.cellTotDisc.Text = CurrencyDesc & "   " & Format(bdiscamt, "FIXED")
             XR.lblTotalAmt.Text = CurrencyDesc & "   " & Format(Val(Header.Attributes.ItemOf("BillAmount").Value), "FIXED")
 
             ErrChk = 15
@@ -333,7 +333,7 @@ Public Class Alexandria
 
             End If
 
-            ErrChk = "65"
+            ErrChk = 65
             Return XR
 
         Catch ex As Exception
