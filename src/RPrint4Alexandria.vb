@@ -1,9 +1,6 @@
 Public Class RPrint4Alexandria
 
-    ''' <summary>
-    ''' Wired to cellUM through the Handles clause, not the method name.
-    ''' </summary>
-    Private Sub cellFree_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellUM.BeforePrint
+    Private Sub cellUM_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellUM.BeforePrint
     End Sub
 
     Private Sub XrTableCell9_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles XrTableCell9.BeforePrint
