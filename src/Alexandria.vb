@@ -62,7 +62,7 @@ Public Class Alexandria
         Dim HeaderXML As XmlDocument
         Dim DR As DataRow
         Dim XR As RPrint4Alexandria
-        Dim sb2 As StringBuilder = Nothing
+        Dim sb As StringBuilder = Nothing
         Dim reader As StringReader
         Dim CustomerResult As String
         Dim CustomerXML As XmlDocument
@@ -186,66 +186,66 @@ Public Class Alexandria
             XR.lblStoreBrand.Text = StoreDetails.Attributes.ItemOf("StoreBrandName").Value
 
             ErrChk = 7
-            sb2 = New StringBuilder
+            sb = New StringBuilder
 
             ' Each non-empty address part is followed by a comma. City and pincode are joined as
             ' "City - 123456." only when both are present; otherwise the city is written alone.
             If StoreDetails.Attributes.ItemOf("Address1").Value <> "" Then
-                sb2.Append(StoreDetails.Attributes.ItemOf("Address1").Value & ",")
+                sb.Append(StoreDetails.Attributes.ItemOf("Address1").Value & ",")
             End If
 
             If StoreDetails.Attributes.ItemOf("Address2").Value <> "" Then
-                sb2.Append(StoreDetails.Attributes.ItemOf("Address2").Value & ",")
+                sb.Append(StoreDetails.Attributes.ItemOf("Address2").Value & ",")
             End If
 
             ErrChk = 8
             If StoreDetails.Attributes.ItemOf("Address3").Value <> "" Then
-                sb2.Append(StoreDetails.Attributes.ItemOf("Address3").Value & ",")
+                sb.Append(StoreDetails.Attributes.ItemOf("Address3").Value & ",")
             End If
 
             If StoreDetails.Attributes.ItemOf("CityName").Value <> "" And StoreDetails.Attributes.ItemOf("Pincode").Value <> "" Then
 
-                sb2.Append(StoreDetails.Attributes.ItemOf("CityName").Value & " - " & StoreDetails.Attributes.ItemOf("Pincode").Value & ".")
+                sb.Append(StoreDetails.Attributes.ItemOf("CityName").Value & " - " & StoreDetails.Attributes.ItemOf("Pincode").Value & ".")
             Else
-                sb2.Append(StoreDetails.Attributes.ItemOf("CityName").Value)
+                sb.Append(StoreDetails.Attributes.ItemOf("CityName").Value)
             End If
 
             If StoreDetails.Attributes.ItemOf("LandLine").Value <> "" Then
-                sb2.Append(StoreDetails.Attributes.ItemOf("LandLine").Value & ",")
+                sb.Append(StoreDetails.Attributes.ItemOf("LandLine").Value & ",")
             End If
 
             ErrChk = 9
-            XR.lblStoreDetails.Text = sb2.ToString
-            sb2 = New StringBuilder
+            XR.lblStoreDetails.Text = sb.ToString
+            sb = New StringBuilder
 
             If CustomerDetails.Attributes.ItemOf("CustomerName").Value <> "" Then
-                sb2.Append(CustomerDetails.Attributes.ItemOf("CustomerName").Value & ",")
+                sb.Append(CustomerDetails.Attributes.ItemOf("CustomerName").Value & ",")
             End If
 
             If CustomerDetails.Attributes.ItemOf("CAAddress1").Value <> "" Then
-                sb2.Append(CustomerDetails.Attributes.ItemOf("CAAddress1").Value & ",")
+                sb.Append(CustomerDetails.Attributes.ItemOf("CAAddress1").Value & ",")
             End If
 
             If CustomerDetails.Attributes.ItemOf("CAAddress2").Value <> "" Then
-                sb2.Append(CustomerDetails.Attributes.ItemOf("CAAddress2").Value & ",")
+                sb.Append(CustomerDetails.Attributes.ItemOf("CAAddress2").Value & ",")
             End If
             If CustomerDetails.Attributes.ItemOf("CAAddress3").Value <> "" Then
-                sb2.Append(CustomerDetails.Attributes.ItemOf("CAAddress3").Value & ",")
+                sb.Append(CustomerDetails.Attributes.ItemOf("CAAddress3").Value & ",")
             End If
 
             ErrChk = 10
             ' Same rule as the store address, except that no full stop follows the pincode.
             If CustomerDetails.Attributes.ItemOf("CACityName").Value <> "" And CustomerDetails.Attributes.ItemOf("CAPinCode").Value <> "" Then
-                sb2.Append(CustomerDetails.Attributes.ItemOf("CACityName").Value & " - " & CustomerDetails.Attributes.ItemOf("CAPinCode").Value)
+                sb.Append(CustomerDetails.Attributes.ItemOf("CACityName").Value & " - " & CustomerDetails.Attributes.ItemOf("CAPinCode").Value)
             Else
-                sb2.Append(CustomerDetails.Attributes.ItemOf("CACityName").Value)
+                sb.Append(CustomerDetails.Attributes.ItemOf("CACityName").Value)
             End If
 
             If CustomerDetails.Attributes.ItemOf("CALandLine").Value <> "" Then
-                sb2.Append(CustomerDetails.Attributes.ItemOf("CALandLine").Value & ",")
+                sb.Append(CustomerDetails.Attributes.ItemOf("CALandLine").Value & ",")
             End If
 
-            XR.lblCustomerDetails.Text = sb2.ToString
+            XR.lblCustomerDetails.Text = sb.ToString
 
             ErrChk = 12
             ' Series and number are joined with no separator, so series "A" with number 125 prints
